@@ -1,0 +1,2 @@
+Public Class Output
+End Class
