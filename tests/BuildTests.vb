@@ -32,9 +32,16 @@ Public Class BuildTests
         Fill("Txt_description", "desc")
         Fill("Txt_1_URL", "http://main.test")
         Fill("Txt_1_Label", "Main")
+        Form.Rdb_1_3.Checked = True
     End Sub
 
-    Private Function Site(color As String, n As Integer, Optional main As Boolean = False) As String
+    ' Sub link n sits in group n + 1.
+    Private Sub FillSub(n As Integer, Optional filled As Boolean = True)
+        Fill("Txt_" & (n + 1) & "_URL", If(filled, "http://s" & n & ".test", ""))
+        Fill("Txt_" & (n + 1) & "_Label", "S" & n)
+    End Sub
+
+    Private Function Site(color As String, n As Integer) As String
         Return "{" & vbCrLf & """color"": """ & color & """," & vbCrLf & """url"": ""http://s" & n & ".test""," & vbCrLf &
             """label"": ""S" & n & """" & vbCrLf & "}"
     End Function
@@ -59,12 +66,10 @@ Public Class BuildTests
     <Fact>
     Public Sub BlockEndsAtFirstEmptySubAndIsSavedCopiedAndShown()
         FillRequired()
-        Form.Rdb_1_3.Checked = True
         Form.Rdb_2_5.Checked = True
         Form.Rdb_5_4.Checked = True
-        For Each n In {2, 3, 5}
-            Fill("Txt_" & n & "_URL", "http://s" & (n - 1) & ".test")
-            Fill("Txt_" & n & "_Label", "S" & (n - 1))
+        For Each n In {1, 2, 4}
+            FillSub(n)
         Next
 
         Dim shown = Click()
@@ -83,13 +88,11 @@ Public Class BuildTests
     <Fact>
     Public Sub AllFourSubLinksAreListedAndClosedOnce()
         FillRequired()
-        Form.Rdb_1_3.Checked = True
         Form.Rdb_3_2.Checked = True
         Form.Rdb_4_3.Checked = True
         Form.Rdb_5_4.Checked = True
-        For n = 2 To 5
-            Fill("Txt_" & n & "_URL", "http://s" & (n - 1) & ".test")
-            Fill("Txt_" & n & "_Label", "S" & (n - 1))
+        For n = 1 To 4
+            FillSub(n)
         Next
 
         Click()
@@ -101,12 +104,10 @@ Public Class BuildTests
     <Fact>
     Public Sub EachEmptySubUrlClosesTheList()
         FillRequired()
-        Form.Rdb_1_3.Checked = True
         ' The third sub link's empty URL is the block test above.
         For Each emptied In {1, 2, 4}
             For n = 1 To 4
-                Fill("Txt_" & (n + 1) & "_URL", If(n = emptied, "", "http://s" & n & ".test"))
-                Fill("Txt_" & (n + 1) & "_Label", "S" & n)
+                FillSub(n, n <> emptied)
             Next
             Click()
             Assert.Equal(Block(Enumerable.Range(1, emptied - 1).Select(Function(n) Site("orange", n)).ToArray()),
