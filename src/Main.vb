@@ -200,6 +200,11 @@ Public Class Main
         Call Application.Restart()
     End Sub
 
+    ' Escapes "\" and the double quote, so that a value stays one string in the text block.
+    Private Function Escape(Value As String) As String
+        Return Value.Replace("\", "\\").Replace(Chr(34), "\" + Chr(34))
+    End Function
+
     ''' <summary>
     ''' Builds the text block, writes it to a new text file on the desktop, copies it to the
     ''' clipboard and then shows it. Only the image URL, title, main URL and main label are
@@ -295,12 +300,12 @@ Public Class Main
             'テキストデータのひな型を作成（メイン）
             Affiliate.Output.TextBox1.Text = _
                 "[kattene]" + Chr(13) + Chr(10) + "{" + Chr(13) _
-                + Chr(10) + Chr(34) + "image" + Chr(34) + ": " + Chr(34) + Txt_image_URL.Text + Chr(34) + "," _
-                + Chr(13) + Chr(10) + Chr(34) + "title" + Chr(34) + ": " + Chr(34) + Txt_Tilte.Text + Chr(34) + "," _
-                + Chr(13) + Chr(10) + Chr(34) + "description" + Chr(34) + ": " + Chr(34) + Txt_description.Text + Chr(34) + "," _
+                + Chr(10) + Chr(34) + "image" + Chr(34) + ": " + Chr(34) + Escape(Txt_image_URL.Text) + Chr(34) + "," _
+                + Chr(13) + Chr(10) + Chr(34) + "title" + Chr(34) + ": " + Chr(34) + Escape(Txt_Tilte.Text) + Chr(34) + "," _
+                + Chr(13) + Chr(10) + Chr(34) + "description" + Chr(34) + ": " + Chr(34) + Escape(Txt_description.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "sites" + Chr(34) + ": [" _
                 + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink1 + Chr(34) + "," _
-                + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Txt_1_URL.Text + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Txt_1_Label.Text + Chr(34) + "," _
+                + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_1_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_1_Label.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "main" + Chr(34) + ": " + Chr(34) + "true" + Chr(34) + Chr(13) _
                 + Chr(10) + "}"
             'サブ１の処理
@@ -314,7 +319,7 @@ Public Class Main
                 'テキストデータのひな型を作成（サブ１）
                 Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
                     + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink2 + Chr(34) + "," _
-                    + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Txt_2_URL.Text + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Txt_2_Label.Text + Chr(34) + Chr(13) + Chr(10) + "}"
+                    + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_2_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_2_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                 'サブ２の処理
                 If Txt_3_URL.Text = "" Then
                     Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + Chr(13) + Chr(10) + "]" & Chr(13) & Chr(10) & "}" & Chr(13) & Chr(10) & "[/kattene]"
@@ -323,7 +328,7 @@ Public Class Main
                     'テキストデータのひな型を作成（サブ2）
                     Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
                         + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink3 + Chr(34) + "," _
-                        + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Txt_3_URL.Text + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Txt_3_Label.Text + Chr(34) + Chr(13) + Chr(10) + "}"
+                        + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_3_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_3_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                     'サブ３の処理
                     If Txt_4_URL.Text = "" Then
                         Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + Chr(13) + Chr(10) + "]" & Chr(13) & Chr(10) & "}" & Chr(13) & Chr(10) & "[/kattene]"
@@ -332,7 +337,7 @@ Public Class Main
                         'テキストデータのひな型を作成（サブ3）
                         Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
                             + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink4 + Chr(34) + "," _
-                            + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Txt_4_URL.Text + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Txt_4_Label.Text + Chr(34) + Chr(13) + Chr(10) + "}"
+                            + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_4_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_4_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                         'サブ４の処理
                         If Txt_5_URL.Text = "" Then
                             Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + Chr(13) + Chr(10) + "]" & Chr(13) & Chr(10) & "}" & Chr(13) & Chr(10) & "[/kattene]"
@@ -341,7 +346,7 @@ Public Class Main
                             'テキストデータのひな型を作成（サブ4）
                             Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
                                 + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink5 + Chr(34) + "," _
-                                + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Txt_5_URL.Text + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Txt_5_Label.Text + Chr(34) + Chr(13) + Chr(10) + "}"
+                                + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_5_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_5_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                             ' With all four sub links filled, the list is closed right after the
                             ' last entry. Only the main entry carries "main": "true", and no entry
                             ' has a comma after its label.
@@ -378,9 +383,10 @@ Public Class Main
             theWrite.WriteLine(Affiliate.Output.TextBox1.Text)
             '作成したファイルを閉じる 
             theWrite.Close()
+            Dim Saved As Boolean = (Err.Number = 0) 'ファイル作成の成否
             '自動でクリップボードにコピー
             Clipboard.SetText(Output.TextBox1.Text)
-            MessageBox.Show("同じ内容のテキストデータをクリップボードにコピーしました。" + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "同じ内容のテキストファイルをデスクトップに作成しました。")
+            MessageBox.Show("同じ内容のテキストデータをクリップボードにコピーしました。" + Chr(13) + Chr(10) + Chr(13) + Chr(10) + If(Saved, "同じ内容のテキストファイルをデスクトップに作成しました。", "テキストファイルをデスクトップに作成できませんでした。"))
             ' Shown modal with this form as owner, so the main form waits until it is closed.
             Output.ShowDialog(Me)
         End If

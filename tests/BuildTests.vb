@@ -29,7 +29,7 @@ Public Class BuildTests
     Private Sub FillRequired()
         Fill("Txt_image_URL", "http://img.test/a.png")
         Fill("Txt_Tilte", "A/B")
-        Fill("Txt_description", "desc")
+        Fill("Txt_description", "12"" \ wide")
         Fill("Txt_1_URL", "http://main.test")
         Fill("Txt_1_Label", "Main")
         Form.Rdb_1_3.Checked = True
@@ -50,7 +50,7 @@ Public Class BuildTests
         Dim main = "{" & vbCrLf & """color"": ""red""," & vbCrLf & """url"": ""http://main.test""," & vbCrLf &
             """label"": ""Main""," & vbCrLf & """main"": ""true""" & vbCrLf & "}"
         Return "[kattene]" & vbCrLf & "{" & vbCrLf & """image"": ""http://img.test/a.png""," & vbCrLf &
-            """title"": ""A/B""," & vbCrLf & """description"": ""desc""," & vbCrLf & """sites"": [" & vbCrLf &
+            """title"": ""A/B""," & vbCrLf & """description"": ""12\"" \\ wide""," & vbCrLf & """sites"": [" & vbCrLf &
             String.Join("," & vbCrLf, {main}.Concat(subs)) & vbCrLf & "]" & vbCrLf & "}" & vbCrLf & "[/kattene]"
     End Function
 
