@@ -24,7 +24,7 @@ Partial Class Main
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Txt_image_URL = New System.Windows.Forms.TextBox()
-        Me.Txt_Tilte = New System.Windows.Forms.TextBox()
+        Me.Txt_Title = New System.Windows.Forms.TextBox()
         Me.Txt_description = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -119,16 +119,16 @@ Partial Class Main
         Me.Txt_image_URL.Size = New System.Drawing.Size(768, 22)
         Me.Txt_image_URL.TabIndex = 1
         '
-        'Txt_Tilte
+        'Txt_Title
         '
-        Me.Txt_Tilte.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Txt_Tilte.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Txt_Tilte.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.Txt_Tilte.Location = New System.Drawing.Point(103, 50)
-        Me.Txt_Tilte.Margin = New System.Windows.Forms.Padding(4)
-        Me.Txt_Tilte.Name = "Txt_Tilte"
-        Me.Txt_Tilte.Size = New System.Drawing.Size(768, 22)
-        Me.Txt_Tilte.TabIndex = 2
+        Me.Txt_Title.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Txt_Title.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Txt_Title.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+        Me.Txt_Title.Location = New System.Drawing.Point(103, 50)
+        Me.Txt_Title.Margin = New System.Windows.Forms.Padding(4)
+        Me.Txt_Title.Name = "Txt_Title"
+        Me.Txt_Title.Size = New System.Drawing.Size(768, 22)
+        Me.Txt_Title.TabIndex = 2
         '
         'Txt_description
         '
@@ -898,7 +898,7 @@ Partial Class Main
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Txt_description)
-        Me.Controls.Add(Me.Txt_Tilte)
+        Me.Controls.Add(Me.Txt_Title)
         Me.Controls.Add(Me.Txt_image_URL)
         Me.Controls.Add(Me.Label1)
         Me.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -923,7 +923,7 @@ Partial Class Main
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Txt_image_URL As System.Windows.Forms.TextBox
-    Friend WithEvents Txt_Tilte As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Title As System.Windows.Forms.TextBox
     Friend WithEvents Txt_description As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

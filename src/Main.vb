@@ -2,17 +2,17 @@ Imports System.Text
 Imports System.IO
 
 Public Class Main
-    Private Sub Txt_Tilte_LostFocus(sender As Object, e As EventArgs) Handles Txt_Tilte.LostFocus
-        If Txt_Tilte.Text = "" Then
-            Txt_Tilte.BackColor = Color.FromArgb(200, 255, 0)
+    Private Sub Txt_Title_LostFocus(sender As Object, e As EventArgs) Handles Txt_Title.LostFocus
+        If Txt_Title.Text = "" Then
+            Txt_Title.BackColor = Color.FromArgb(200, 255, 0)
         Else
-            Txt_Tilte.BackColor = Color.White
+            Txt_Title.BackColor = Color.White
         End If
     End Sub
 
-    Private Sub Txt_Tilte_TextChanged(sender As Object, e As EventArgs) Handles Txt_Tilte.TextChanged
+    Private Sub Txt_Title_TextChanged(sender As Object, e As EventArgs) Handles Txt_Title.TextChanged
         ' The preview title and description follow each keystroke, unlike the image.
-        Txt_View_Title.Text = Txt_Tilte.Text
+        Txt_View_Title.Text = Txt_Title.Text
     End Sub
 
     ''' <summary>
@@ -222,7 +222,7 @@ Public Class Main
         If Txt_image_URL.Text = "" Then
             MessageBox.Show("画像のURLを入力してください")
             Return
-        ElseIf Txt_Tilte.Text = "" Then
+        ElseIf Txt_Title.Text = "" Then
             MessageBox.Show("タイトルや商品名を入力してください")
             Exit Sub
         ElseIf Txt_1_URL.Text = "" Then
@@ -301,7 +301,7 @@ Public Class Main
             Affiliate.Output.TextBox1.Text = _
                 "[kattene]" + Chr(13) + Chr(10) + "{" + Chr(13) _
                 + Chr(10) + Chr(34) + "image" + Chr(34) + ": " + Chr(34) + Escape(Txt_image_URL.Text) + Chr(34) + "," _
-                + Chr(13) + Chr(10) + Chr(34) + "title" + Chr(34) + ": " + Chr(34) + Escape(Txt_Tilte.Text) + Chr(34) + "," _
+                + Chr(13) + Chr(10) + Chr(34) + "title" + Chr(34) + ": " + Chr(34) + Escape(Txt_Title.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "description" + Chr(34) + ": " + Chr(34) + Escape(Txt_description.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "sites" + Chr(34) + ": [" _
                 + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink1 + Chr(34) + "," _
@@ -363,7 +363,7 @@ Public Class Main
             Dim Time1 As String   '時間用
             Time1 = Format(Now, "HHmmss") 'フォーマット時・分・秒の代入
             'ファイル名に使えない文字を置き換える
-            Dim Title1 As String = Txt_Tilte.Text
+            Dim Title1 As String = Txt_Title.Text
             ' Replaces every character not allowed in a file name, including "\" and "/", so the
             ' title cannot add a folder level. For example, "A/B:C" becomes "A_B_C".
             For Each BadChar As Char In Path.GetInvalidFileNameChars()

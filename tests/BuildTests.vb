@@ -28,7 +28,7 @@ Public Class BuildTests
 
     Private Sub FillRequired()
         Fill("Txt_image_URL", "http://img.test/a.png")
-        Fill("Txt_Tilte", "A/B")
+        Fill("Txt_Title", "A/B")
         Fill("Txt_description", "12"" \ wide")
         Fill("Txt_1_URL", "http://main.test")
         Fill("Txt_1_Label", "Main")
@@ -121,7 +121,7 @@ Public Class BuildTests
         ' Emptied from the bottom up, so each click has the newly emptied field as the topmost.
         For Each c In {("Txt_1_Label", "メインのラベル・ショップ名を入力してください"),
                        ("Txt_1_URL", "メインのURLを入力してください"),
-                       ("Txt_Tilte", "タイトルや商品名を入力してください"),
+                       ("Txt_Title", "タイトルや商品名を入力してください"),
                        ("Txt_image_URL", "画像のURLを入力してください")}
             Fill(c.Item1, "")
             Assert.Equal({c.Item2}, Click())

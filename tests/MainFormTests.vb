@@ -39,7 +39,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub RequiredBoxIsMarkedWhileEmpty()
-        For Each b In {Form.Txt_image_URL, Form.Txt_Tilte, Form.Txt_description}
+        For Each b In {Form.Txt_image_URL, Form.Txt_Title, Form.Txt_description}
             Leave(b, "x")
             WaitForImage()
             Assert.Equal(Color.White.ToArgb(), b.BackColor.ToArgb())
@@ -50,7 +50,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub TitleAndDescriptionArePreviewedAsTyped()
-        Form.Txt_Tilte.Text = "Title"
+        Form.Txt_Title.Text = "Title"
         Form.Txt_description.Text = "Text"
         Assert.Equal("Title", Form.Txt_View_Title.Text)
         Assert.Equal("Text", Form.Txt_View_description.Text)
