@@ -37,11 +37,9 @@ Public Class Main
         Else
             '改行を削除
             Txt_description.BackColor = Color.White
-            Dim Str As String = Txt_description.Text
             ' Catches line breaks that arrive by paste, replacing each with a full-width space.
             ' Only CR+LF pairs match Environment.NewLine; a lone CR or LF is kept.
-            Str = Str.Replace(Environment.NewLine, "　")
-            Txt_description.Text = Str
+            Txt_description.Text = Txt_description.Text.Replace(Environment.NewLine, "　")
         End If
     End Sub
     Private Sub Txt_description_TextChanged(sender As Object, e As EventArgs) Handles Txt_description.TextChanged
@@ -211,11 +209,11 @@ Public Class Main
     ''' required; the first empty one shows a message and nothing is built.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim TextPink1 As String
-        Dim TextPink2 As String
-        Dim TextPink3 As String
-        Dim TextPink4 As String
-        Dim TextPink5 As String
+        Dim TextColor1 As String
+        Dim TextColor2 As String
+        Dim TextColor3 As String
+        Dim TextColor4 As String
+        Dim TextColor5 As String
 
         ' The checks run in screen order, so the message always points at the topmost missing
         ' field.
@@ -235,67 +233,67 @@ Public Class Main
         Else
             '色の設定（メイン）
             If Rdb_1_5.Checked = True Then
-                TextPink1 = "pink"
+                TextColor1 = "pink"
             ElseIf Rdb_1_4.Checked = True Then
-                TextPink1 = "green"
+                TextColor1 = "green"
             ElseIf Rdb_1_3.Checked = True Then
-                TextPink1 = "red"
+                TextColor1 = "red"
             ElseIf Rdb_1_2.Checked = True Then
-                TextPink1 = "blue"
+                TextColor1 = "blue"
             Else
-                TextPink1 = "orange"
+                TextColor1 = "orange"
             End If
 
             '色の設定（サブ１）
             If Rdb_2_5.Checked = True Then
-                TextPink2 = "pink"
+                TextColor2 = "pink"
             ElseIf Rdb_2_4.Checked = True Then
-                TextPink2 = "green"
+                TextColor2 = "green"
             ElseIf Rdb_2_3.Checked = True Then
-                TextPink2 = "red"
+                TextColor2 = "red"
             ElseIf Rdb_2_2.Checked = True Then
-                TextPink2 = "blue"
+                TextColor2 = "blue"
             Else
-                TextPink2 = "orange"
+                TextColor2 = "orange"
             End If
 
             '色の設定（サブ２）
             If Rdb_3_5.Checked = True Then
-                TextPink3 = "pink"
+                TextColor3 = "pink"
             ElseIf Rdb_3_4.Checked = True Then
-                TextPink3 = "green"
+                TextColor3 = "green"
             ElseIf Rdb_3_3.Checked = True Then
-                TextPink3 = "red"
+                TextColor3 = "red"
             ElseIf Rdb_3_2.Checked = True Then
-                TextPink3 = "blue"
+                TextColor3 = "blue"
             Else
-                TextPink3 = "orange"
+                TextColor3 = "orange"
             End If
 
             '色の設定（サブ３）
             If Rdb_4_5.Checked = True Then
-                TextPink4 = "pink"
+                TextColor4 = "pink"
             ElseIf Rdb_4_4.Checked = True Then
-                TextPink4 = "green"
+                TextColor4 = "green"
             ElseIf Rdb_4_3.Checked = True Then
-                TextPink4 = "red"
+                TextColor4 = "red"
             ElseIf Rdb_4_2.Checked = True Then
-                TextPink4 = "blue"
+                TextColor4 = "blue"
             Else
-                TextPink4 = "orange"
+                TextColor4 = "orange"
             End If
 
             '色の設定（サブ４）
             If Rdb_5_5.Checked = True Then
-                TextPink5 = "pink"
+                TextColor5 = "pink"
             ElseIf Rdb_5_4.Checked = True Then
-                TextPink5 = "green"
+                TextColor5 = "green"
             ElseIf Rdb_5_3.Checked = True Then
-                TextPink5 = "red"
+                TextColor5 = "red"
             ElseIf Rdb_5_2.Checked = True Then
-                TextPink5 = "blue"
+                TextColor5 = "blue"
             Else
-                TextPink5 = "orange"
+                TextColor5 = "orange"
             End If
             'テキストデータのひな型を作成（メイン）
             Affiliate.Output.TextBox1.Text = _
@@ -304,7 +302,7 @@ Public Class Main
                 + Chr(13) + Chr(10) + Chr(34) + "title" + Chr(34) + ": " + Chr(34) + Escape(Txt_Title.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "description" + Chr(34) + ": " + Chr(34) + Escape(Txt_description.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "sites" + Chr(34) + ": [" _
-                + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink1 + Chr(34) + "," _
+                + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextColor1 + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_1_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_1_Label.Text) + Chr(34) + "," _
                 + Chr(13) + Chr(10) + Chr(34) + "main" + Chr(34) + ": " + Chr(34) + "true" + Chr(34) + Chr(13) _
                 + Chr(10) + "}"
@@ -318,7 +316,7 @@ Public Class Main
             Else
                 'テキストデータのひな型を作成（サブ１）
                 Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
-                    + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink2 + Chr(34) + "," _
+                    + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextColor2 + Chr(34) + "," _
                     + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_2_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_2_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                 'サブ２の処理
                 If Txt_3_URL.Text = "" Then
@@ -327,7 +325,7 @@ Public Class Main
                 Else
                     'テキストデータのひな型を作成（サブ2）
                     Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
-                        + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink3 + Chr(34) + "," _
+                        + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextColor3 + Chr(34) + "," _
                         + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_3_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_3_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                     'サブ３の処理
                     If Txt_4_URL.Text = "" Then
@@ -336,7 +334,7 @@ Public Class Main
                     Else
                         'テキストデータのひな型を作成（サブ3）
                         Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
-                            + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink4 + Chr(34) + "," _
+                            + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextColor4 + Chr(34) + "," _
                             + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_4_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_4_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                         'サブ４の処理
                         If Txt_5_URL.Text = "" Then
@@ -345,7 +343,7 @@ Public Class Main
                         Else
                             'テキストデータのひな型を作成（サブ4）
                             Affiliate.Output.TextBox1.Text = Affiliate.Output.TextBox1.Text + "," _
-                                + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextPink5 + Chr(34) + "," _
+                                + Chr(13) + Chr(10) + "{" + Chr(13) + Chr(10) + Chr(34) + "color" + Chr(34) + ": " + Chr(34) + TextColor5 + Chr(34) + "," _
                                 + Chr(13) + Chr(10) + Chr(34) + "url" + Chr(34) + ": " + Chr(34) + Escape(Txt_5_URL.Text) + Chr(34) + "," + Chr(13) + Chr(10) + Chr(34) + "label" + Chr(34) + ": " + Chr(34) + Escape(Txt_5_Label.Text) + Chr(34) + Chr(13) + Chr(10) + "}"
                             ' With all four sub links filled, the list is closed right after the
                             ' last entry. Only the main entry carries "main": "true", and no entry
